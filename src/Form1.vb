@@ -293,6 +293,10 @@ Public Class Form1
             MessageBox.Show(ex.Message)
         End Try
 
+        ' Mono raises Closing from Application.Exit too (.NET Framework does not), so the exit that
+        ' follows must not be cancelled.
+        RemoveHandler MyBase.Closing, AddressOf form1_Closing
+
     End Sub
 
     ''' <summary>

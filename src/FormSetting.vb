@@ -129,9 +129,10 @@ Public Class FormSetting
         ' of the saved ones.
         ConfigurationManager.RefreshSection("appSettings")
 
-        ' Cancel does nothing, so the dialog stays open.
+        ' Cancel does nothing, so the dialog stays open. Under Mono the quit that Restart posts ends
+        ' this dialog's loop rather than the main one, so End stops the old process.
         Select Case MsgBox("Configurazione Salvata, Riavviare L'Applicazione?", MsgBoxStyle.YesNoCancel, "Riavvia")
-            Case vbYes : Form1.CloseProcess() : Application.Restart()
+            Case vbYes : Form1.CloseProcess() : Application.Restart() : End
             Case vbNo : Me.Close()
         End Select
 
