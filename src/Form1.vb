@@ -385,9 +385,11 @@ Public Class Form1
             Exit Sub
         End Try
 
-        ' The label is set to "KO" only when a reader thread exists.
+        ' The label is set to "KO" only when a reader thread exists. With no reader the status is
+        ' unknown again, so the refresh stops showing the last pallet read.
         If Not (ThrendPLCrw Is Nothing) Then
             ThrendPLCrw.Abort()
+            Plcstatus = 0
             LabelPLCStConn.Text = "KO"
             LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         End If
