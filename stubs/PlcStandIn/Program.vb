@@ -39,7 +39,7 @@ Module Program
                     Line = Reader.ReadLine()
                 Loop
             Catch ex As IOException
-                ' The client went away, or a file was being written: the client connects again.
+                ' The client went away; it connects again when it needs to.
             End Try
         End Using
     End Sub
