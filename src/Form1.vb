@@ -371,14 +371,19 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Disconnect is called before the reader thread is aborted.
+    ''' The reader thread is stopped before Disconnect, so that it neither uses the client at the
+    ''' same time nor connects it again.
     ''' </summary>
     Public Sub PLC_Disconnect() 'Disconnessione Al PLC
-        'Disconnettiti dal PLC
+        If Not (ThrendPLCrw Is Nothing) Then
+            ThrendPLCrw.Abort()
+            ThrendPLCrw.Join()
+        End If
 
+        'Disconnettiti dal PLC
         Try
-            ' If Disconnect throws, the method returns here and leaves the reader thread, the
-            ' label and both menu items as they were.
+            ' If Disconnect throws, the method returns here and leaves the label and both menu
+            ' items as they were.
             ClientS7.Disconnect()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -388,7 +393,6 @@ Public Class Form1
         ' The label is set to "KO" only when a reader thread exists. With no reader the status is
         ' unknown again, so the refresh stops showing the last pallet read.
         If Not (ThrendPLCrw Is Nothing) Then
-            ThrendPLCrw.Abort()
             Plcstatus = 0
             LabelPLCStConn.Text = "KO"
             LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
