@@ -350,7 +350,7 @@ Public Class Form1
             ConnettiToolStripMenuItem.Enabled = False
             DisconnettiToolStripMenuItem.Enabled = True
             LabelPLCStConn.Text = "OK"
-            LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+            LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
 
             ' The reader thread starts only after a successful connect. Connetti is disabled just
             ' above, so a second click cannot start a second reader while this one runs.
@@ -362,7 +362,7 @@ Public Class Form1
             ConnettiToolStripMenuItem.Enabled = True
             DisconnettiToolStripMenuItem.Enabled = False
             LabelPLCStConn.Text = "KO"
-            LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+            LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
 
             MsgBox(ClientS7.ErrorText(ConnStatus))
 
@@ -395,7 +395,7 @@ Public Class Form1
         If Not (ThrendPLCrw Is Nothing) Then
             Plcstatus = 0
             LabelPLCStConn.Text = "KO"
-            LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+            LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
         End If
 
         ConnettiToolStripMenuItem.Enabled = True
@@ -437,16 +437,16 @@ Public Class Form1
                     'Mettere i vari colori del bottone
                     Case 8
                         LabelPLCStConn.Text = "OK"
-                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                     Case 4
                         LabelPLCStConn.Text = "KO"
-                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                     Case 0
                         LabelPLCStConn.Text = "?"
-                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                     Case Else
                         LabelPLCStConn.Text = "?"
-                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                        LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                 End Select
 
                 ' Pallet data is shown only in run state. In any other state every panel is hidden
@@ -626,112 +626,112 @@ Public Class Form1
 
 
                             LabelFStM10Res.Text = "OK"
-                            LabelFStM10Res.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStM10Res.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSM10Buono And FromPLCM30.RSM10Scarto Then
                             LabelFStM10Res.Text = "KO"
-                            LabelFStM10Res.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStM10Res.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
                             LabelFStM10Res.Text = "/"
-                            LabelFStM10Res.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStM10Res.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         ' The six A15a screw indicators and the two A15b checks follow the same
                         ' Buono/Scarto rule but show colour only, with no text.
                         If FromPLCM30.RSA15aAvv1Buono And Not FromPLCM30.RSA15aAvv1Scarto Then
-                            LabelFStA15aAvv1.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv1.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSA15aAvv1Buono And FromPLCM30.RSA15aAvv1Scarto Then
-                            LabelFStA15aAvv1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv1.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15aAvv1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15aAvv1.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.RSA15aAvv2Buono And Not FromPLCM30.RSA15aAvv2Scarto Then
-                            LabelFStA15aAvv2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv2.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSA15aAvv2Buono And FromPLCM30.RSA15aAvv2Scarto Then
-                            LabelFStA15aAvv2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv2.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15aAvv2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15aAvv2.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.RSA15aAvv3Buono And Not FromPLCM30.RSA15aAvv3Scarto Then
-                            LabelFStA15aAvv3.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv3.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSA15aAvv3Buono And FromPLCM30.RSA15aAvv3Scarto Then
-                            LabelFStA15aAvv3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv3.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15aAvv3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15aAvv3.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.RSA15aAvv4Buono And Not FromPLCM30.RSA15aAvv4Scarto Then
-                            LabelFStA15aAvv4.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv4.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSA15aAvv4Buono And FromPLCM30.RSA15aAvv4Scarto Then
-                            LabelFStA15aAvv4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv4.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15aAvv4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15aAvv4.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.RSA15aAvv5Buono And Not FromPLCM30.RSA15aAvv5Scarto Then
-                            LabelFStA15aAvv5.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv5.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSA15aAvv5Buono And FromPLCM30.RSA15aAvv5Scarto Then
-                            LabelFStA15aAvv5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv5.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15aAvv5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15aAvv5.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.RSA15aAvv6Buono And Not FromPLCM30.RSA15aAvv6Scarto Then
-                            LabelFStA15aAvv6.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv6.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSA15aAvv6Buono And FromPLCM30.RSA15aAvv6Scarto Then
-                            LabelFStA15aAvv6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15aAvv6.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15aAvv6.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15aAvv6.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.CKA15bVitibuono And Not FromPLCM30.CKA15bVitiscarto Then
-                            LabelFStA15bCkV.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15bCkV.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.CKA15bVitibuono And FromPLCM30.CKA15bVitiscarto Then
-                            LabelFStA15bCkV.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15bCkV.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15bCkV.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15bCkV.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.BWA15bBuono And Not FromPLCM30.BWA15bScarto Then
-                            LabelFStA15bCkB.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15bCkB.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.BWA15bBuono And FromPLCM30.BWA15bScarto Then
-                            LabelFStA15bCkB.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA15bCkB.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
-                            LabelFStA15bCkB.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA15bCkB.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.RSM20Buono And Not FromPLCM30.RSM20Scarto Then
                             LabelFStM20Res.Text = "OK"
-                            LabelFStM20Res.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStM20Res.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.RSM20Buono And FromPLCM30.RSM20Scarto Then
                             LabelFStM20Res.Text = "KO"
-                            LabelFStM20Res.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStM20Res.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
                             LabelFStM20Res.Text = "/"
-                            LabelFStM20Res.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStM20Res.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.MLA25aBuono And Not FromPLCM30.MLA25aScarto Then
                             LabelFStA25aRes.Text = "OK"
-                            LabelFStA25aRes.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA25aRes.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.MLA25aBuono And FromPLCM30.MLA25aScarto Then
                             LabelFStA25aRes.Text = "KO"
-                            LabelFStA25aRes.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA25aRes.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
                             LabelFStA25aRes.Text = "/"
-                            LabelFStA25aRes.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA25aRes.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         If FromPLCM30.BWA25bBuono And Not FromPLCM30.BWA25bScarto Then
                             LabelFStA25bRes.Text = "OK"
-                            LabelFStA25bRes.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA25bRes.BackColor = System.Drawing.Color.FromArgb(128, 255, 128)
                         ElseIf Not FromPLCM30.BWA25bBuono And FromPLCM30.BWA25bScarto Then
                             LabelFStA25bRes.Text = "KO"
-                            LabelFStA25bRes.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+                            LabelFStA25bRes.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Else
                             LabelFStA25bRes.Text = "/"
-                            LabelFStA25bRes.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+                            LabelFStA25bRes.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                         End If
 
                         ' Part numbers are compared as exact strings, so any difference in case or
