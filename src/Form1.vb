@@ -12,8 +12,8 @@ Public Class Form1
     Private config As System.Configuration.Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
 
     Private ClientS7 As S7Client
-    Private ThrendPLCrw As Thread
-    Private ThrendMainProcess As Thread
+    Private ThreadPLCrw As Thread
+    Private ThreadMainProcess As Thread
     Public UpdateForm As UpdateFormDelegate
     Private FromPLCClock1S As Boolean
     Private FromPLCAttPalletM30 As Boolean
@@ -277,12 +277,12 @@ Public Class Form1
 
     Public Sub CloseProcess()
 
-        ' ThrendMainProcess is always set in Form1_Load, so it is aborted without a check.
-        ' ThrendPLCrw stays Nothing when no connect has ever succeeded.
-        ThrendMainProcess.Abort()
+        ' ThreadMainProcess is always set in Form1_Load, so it is aborted without a check.
+        ' ThreadPLCrw stays Nothing when no connect has ever succeeded.
+        ThreadMainProcess.Abort()
 
-        If Not (ThrendPLCrw Is Nothing) Then
-            ThrendPLCrw.Abort()
+        If Not (ThreadPLCrw Is Nothing) Then
+            ThreadPLCrw.Abort()
         End If
 
         ' A disconnect error is shown rather than thrown, so the caller still goes on to
@@ -354,8 +354,8 @@ Public Class Form1
 
             ' The reader thread starts only after a successful connect. Connetti is disabled just
             ' above, so a second click cannot start a second reader while this one runs.
-            ThrendPLCrw = New Thread(AddressOf PLCrw)
-            ThrendPLCrw.Start()
+            ThreadPLCrw = New Thread(AddressOf PLCrw)
+            ThreadPLCrw.Start()
 
         Else
             'Non Connesso
@@ -375,9 +375,9 @@ Public Class Form1
     ''' same time nor connects it again.
     ''' </summary>
     Public Sub PLC_Disconnect() 'Disconnessione Al PLC
-        If Not (ThrendPLCrw Is Nothing) Then
-            ThrendPLCrw.Abort()
-            ThrendPLCrw.Join()
+        If Not (ThreadPLCrw Is Nothing) Then
+            ThreadPLCrw.Abort()
+            ThreadPLCrw.Join()
         End If
 
         'Disconnettiti dal PLC
@@ -392,7 +392,7 @@ Public Class Form1
 
         ' The label is set to "KO" only when a reader thread exists. With no reader the status is
         ' unknown again, so the refresh stops showing the last pallet read.
-        If Not (ThrendPLCrw Is Nothing) Then
+        If Not (ThreadPLCrw Is Nothing) Then
             Plcstatus = 0
             LabelPLCStConn.Text = "KO"
             LabelPLCStConn.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
@@ -408,8 +408,8 @@ Public Class Form1
         ' The refresh thread starts before the first connect and runs for the life of the form.
         ' Until the reader sets Plcstatus it stays 0, so the display shows "?" and the
         ' lostconnection pictures.
-        ThrendMainProcess = New Thread(AddressOf MainProcess)
-        ThrendMainProcess.Start()
+        ThreadMainProcess = New Thread(AddressOf MainProcess)
+        ThreadMainProcess.Start()
 
         PLC_Connect()
 
